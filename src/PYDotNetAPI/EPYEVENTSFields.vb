@@ -1,0 +1,20 @@
+Imports System.Runtime.InteropServices
+
+Namespace PYDotNetAPI
+<Guid("3C312F61-35B2-42F8-8116-F2D553C9B175")> _
+Public Enum EPYEVENTSFields
+	''' <summary>
+	''' Values run 1 through 10 by position, so IMPORTID is 10.
+	''' </summary>
+	PYEVENTS_fld_PY7EVENTSID = 1
+	PYEVENTS_fld_PY7EMPLOYEESID
+	PYEVENTS_fld_EVENTID
+	PYEVENTS_fld_SCHEDULEDDATE
+	PYEVENTS_fld_ACTUALDATE
+	PYEVENTS_fld_APPROVEDBY
+	PYEVENTS_fld_APPROVEDBYID
+	PYEVENTS_fld_COMMENTS
+	PYEVENTS_fld_NOTES
+	PYEVENTS_fld_IMPORTID
+End Enum
+End Namespace

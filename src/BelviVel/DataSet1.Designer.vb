@@ -5,6 +5,516 @@ Partial Public Class DataSet1
     Partial Public Class PIS_TabDataTable
         Inherits Global.System.Data.TypedTableBase(Of PIS_TabRow)
         
+        Private columns_emp_id As Global.System.Data.DataColumn
+        
+        Private columns_emp_ssn As Global.System.Data.DataColumn
+        
+        Private columns_SUTA As Global.System.Data.DataColumn
+        
+        Private columns_Tmp As Global.System.Data.DataColumn
+        
+        Private columns_Position As Global.System.Data.DataColumn
+        
+        Private columns_PositionID As Global.System.Data.DataColumn
+        
+        Private columns_DeptID As Global.System.Data.DataColumn
+        
+        Private columns_Function As Global.System.Data.DataColumn
+        
+        Private columns_Ethnicity As Global.System.Data.DataColumn
+        
+        Private columni_Tmp As Global.System.Data.DataColumn
+        
+        Private columns_LastName As Global.System.Data.DataColumn
+        
+        Private columns_FirstName As Global.System.Data.DataColumn
+        
+        Private columns_MiddleName As Global.System.Data.DataColumn
+        
+        Private columns_Address As Global.System.Data.DataColumn
+        
+        Private columns_City As Global.System.Data.DataColumn
+        
+        Private columns_State As Global.System.Data.DataColumn
+        
+        Private columns_Zip As Global.System.Data.DataColumn
+        
+        Private columns_Sex As Global.System.Data.DataColumn
+        
+        Private columns_HomePhone As Global.System.Data.DataColumn
+        
+        Private columns_EmergencyPhone As Global.System.Data.DataColumn
+        
+        Private columns_Contact As Global.System.Data.DataColumn
+        
+        Private columns_HireDate As Global.System.Data.DataColumn
+        
+        Private columns_TermDate As Global.System.Data.DataColumn
+        
+        Private columns_ReHireDate As Global.System.Data.DataColumn
+        
+        Private columns_BirthDate As Global.System.Data.DataColumn
+        
+        Private columns_Department As Global.System.Data.DataColumn
+        
+        Private columns_Title As Global.System.Data.DataColumn
+        
+        Private columns_Type As Global.System.Data.DataColumn
+        
+        Private columni_HoursPerWeek As Global.System.Data.DataColumn
+        
+        Private columni_FederalExemptions As Global.System.Data.DataColumn
+        
+        Private columnm_FederalWHAmount As Global.System.Data.DataColumn
+        
+        Private columni_StateExemptions As Global.System.Data.DataColumn
+        
+        Private columnm_StateWHAmount As Global.System.Data.DataColumn
+        
+        Private columns_MaritalStatus As Global.System.Data.DataColumn
+        
+        Private columns_EmploymentStatus As Global.System.Data.DataColumn
+        
+        Private columnm_TSADeductAmt As Global.System.Data.DataColumn
+        
+        Private columnm_InsuranceAmt As Global.System.Data.DataColumn
+        
+        Private columnm_DentalAmt As Global.System.Data.DataColumn
+        
+        Private columnm_VisionAmt As Global.System.Data.DataColumn
+        
+        Private columnm_ExtraLifeAmt As Global.System.Data.DataColumn
+        
+        Private columns_PayType As Global.System.Data.DataColumn
+        
+        Private columnm_PayRate As Global.System.Data.DataColumn
+        
+        Private columns_DistAcct01 As Global.System.Data.DataColumn
+        
+        Private columns_DistAcct02 As Global.System.Data.DataColumn
+        
+        Private columns_DistAcct03 As Global.System.Data.DataColumn
+        
+        Private columns_DistAcct04 As Global.System.Data.DataColumn
+        
+        Private columns_DistAcct05 As Global.System.Data.DataColumn
+        
+        Private columns_DistAcct06 As Global.System.Data.DataColumn
+        
+        Private columns_DistAcct07 As Global.System.Data.DataColumn
+        
+        Private columns_DistAcct08 As Global.System.Data.DataColumn
+        
+        Private columns_DistAcct09 As Global.System.Data.DataColumn
+        
+        Private columns_DistAcct10 As Global.System.Data.DataColumn
+        
+        Private columns_DistAcct11 As Global.System.Data.DataColumn
+        
+        Private columns_DistAcct12 As Global.System.Data.DataColumn
+        
+        Private columns_DistAcct13 As Global.System.Data.DataColumn
+        
+        Private columns_DistAcct14 As Global.System.Data.DataColumn
+        
+        Private columns_DistAcct15 As Global.System.Data.DataColumn
+        
+        Private columns_DistAcct16 As Global.System.Data.DataColumn
+        
+        Private columns_DistAcct17 As Global.System.Data.DataColumn
+        
+        Private columns_DistAcct18 As Global.System.Data.DataColumn
+        
+        Private columns_DistAcct19 As Global.System.Data.DataColumn
+        
+        Private columns_DistAcct20 As Global.System.Data.DataColumn
+        
+        Private columnm_DistAmt01 As Global.System.Data.DataColumn
+        
+        Private columnm_DistAmt02 As Global.System.Data.DataColumn
+        
+        Private columnm_DistAmt03 As Global.System.Data.DataColumn
+        
+        Private columnm_DistAmt04 As Global.System.Data.DataColumn
+        
+        Private columnm_DistAmt05 As Global.System.Data.DataColumn
+        
+        Private columnm_DistAmt06 As Global.System.Data.DataColumn
+        
+        Private columnm_DistAmt07 As Global.System.Data.DataColumn
+        
+        Private columnm_DistAmt08 As Global.System.Data.DataColumn
+        
+        Private columnm_DistAmt09 As Global.System.Data.DataColumn
+        
+        Private columnm_DistAmt10 As Global.System.Data.DataColumn
+        
+        Private columnm_DistAmt11 As Global.System.Data.DataColumn
+        
+        Private columnm_DistAmt12 As Global.System.Data.DataColumn
+        
+        Private columnm_DistAmt13 As Global.System.Data.DataColumn
+        
+        Private columnm_DistAmt14 As Global.System.Data.DataColumn
+        
+        Private columnm_DistAmt15 As Global.System.Data.DataColumn
+        
+        Private columnm_DistAmt16 As Global.System.Data.DataColumn
+        
+        Private columnm_DistAmt17 As Global.System.Data.DataColumn
+        
+        Private columnm_DistAmt18 As Global.System.Data.DataColumn
+        
+        Private columnm_DistAmt19 As Global.System.Data.DataColumn
+        
+        Private columnm_DistAmt20 As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "PIS_Tab"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property s_emp_idColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columns_emp_id
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property s_emp_ssnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columns_emp_ssn
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property s_SUTAColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columns_SUTA
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property s_TmpColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columns_Tmp
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property s_PositionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columns_Position
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property s_PositionIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columns_PositionID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property s_DeptIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columns_DeptID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property s_FunctionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columns_Function
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property s_EthnicityColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columns_Ethnicity
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property i_TmpColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columni_Tmp
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property s_LastNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columns_LastName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property s_FirstNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columns_FirstName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property s_MiddleNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columns_MiddleName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property s_AddressColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columns_Address
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property s_CityColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columns_City
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property s_StateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columns_State
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property s_ZipColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columns_Zip
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property s_SexColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columns_Sex
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property s_HomePhoneColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columns_HomePhone
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property s_EmergencyPhoneColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columns_EmergencyPhone
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property s_ContactColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columns_Contact
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property s_HireDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columns_HireDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property s_TermDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columns_TermDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property s_ReHireDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columns_ReHireDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property s_BirthDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columns_BirthDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property s_DepartmentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columns_Department
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property s_TitleColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columns_Title
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property s_TypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columns_Type
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property i_HoursPerWeekColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columni_HoursPerWeek
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property i_FederalExemptionsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columni_FederalExemptions
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property m_FederalWHAmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnm_FederalWHAmount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property i_StateExemptionsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columni_StateExemptions
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property m_StateWHAmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnm_StateWHAmount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property s_MaritalStatusColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columns_MaritalStatus
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property s_EmploymentStatusColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columns_EmploymentStatus
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property m_TSADeductAmtColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnm_TSADeductAmt
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property m_InsuranceAmtColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnm_InsuranceAmt
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property m_DentalAmtColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnm_DentalAmt
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property m_VisionAmtColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnm_VisionAmt
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property m_ExtraLifeAmtColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnm_ExtraLifeAmt
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property s_PayTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columns_PayType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property m_PayRateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnm_PayRate
+            End Get
+        End Property
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property s_DistAcct01Column() As Global.System.Data.DataColumn
@@ -553,6 +1063,45 @@ Partial Public Class DataSet1
             Me.columnm_DistAmt20 = MyBase.Columns("m_DistAmt20")
         End Sub
         
+    End Class
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub PIS_TabRowChangeEventHandler(ByVal sender As Object, ByVal e As PIS_TabRowChangeEvent)
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Class PIS_TabRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As PIS_TabRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New(ByVal row As PIS_TabRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Row() As PIS_TabRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
     End Class
     
 End Class

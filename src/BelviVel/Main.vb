@@ -245,8 +245,8 @@ Public Class Main
 
         Dim objGalvaliaWorksFolder As String = "C:\ProgramData"
         Dim objPISReportFolder As String = "PIS Report"
-        Dim objMMWorksReportFolder = objGalvaliaWorksFolder & "\" & objPISReportFolder
-        Dim objOutputFileName = objMMWorksReportFolder & "\" & "PISOutput.xml"
+        Dim objMMWorksReportFolder = Path.Combine(objGalvaliaWorksFolder, objPISReportFolder)
+        Dim objOutputFileName = Path.Combine(objMMWorksReportFolder, "PISOutput.xml")
 
         'test to see if we have CREATE directiry priviledges at C:\ProgramData
         Try
@@ -917,7 +917,7 @@ Public Class Main
         Dim reportFileName As String = "PISReport"
 
         Dim oDocument As ReportDocument
-        Dim FileLocation As String = System.Windows.Forms.Application.StartupPath & "\" & reportFileName & ".rpt"
+        Dim FileLocation As String = Path.Combine(System.Windows.Forms.Application.StartupPath, reportFileName & ".rpt")
 
         If Not File.Exists(FileLocation) Then
             Throw New Exception("Unable to locate report file:" & vbCr & vbLf & FileLocation)

@@ -7,6 +7,6 @@ Public Interface IBBAddress
 	''' As the default property, address(field) reads one field by its EADDRESSFields value.
 	''' </summary>
 	<DispId(1745027072)> _
-	Default Property Fields(<[In]()> ByVal cmp As EADDRESSFields) As Object
+	Default Property Item(<[In]()> ByVal cmp As EADDRESSFields) As Object
 End Interface
 End Namespace

@@ -7,6 +7,6 @@ Public Interface IBBAttribute
 	''' As the default property, attr(Attribute_fld_VALUE) passes field number 3 to the server.
 	''' </summary>
 	<DispId(1745027094)> _
-	Default Property Fields(<[In]()> ByVal cmp As EattributeFields) As Object
+	Default Property Item(<[In]()> ByVal cmp As EattributeFields) As Object
 End Interface
 End Namespace

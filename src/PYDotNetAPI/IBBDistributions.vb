@@ -7,7 +7,7 @@ Namespace PYDotNetAPI
 <ComImport(), Guid("93255B45-08F9-11D5-91BA-00C04F64899D")> _
 Public Interface IBBDistribution
 	<DispId(1745027073)> _
-	Default Property Fields(<[In]()> ByVal cmp As EBBDistributionsFields) As Object
+	Default Property Item(<[In]()> ByVal cmp As EBBDistributionsFields) As Object
 End Interface
 
 <ComImport(), Guid("93255B47-08F9-11D5-91BA-00C04F64899D")> _

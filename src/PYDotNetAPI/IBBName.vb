@@ -8,6 +8,6 @@ Public Interface IBBName
 	''' server's.
 	''' </summary>
 	<DispId(1745027072)> _
-	Default Property Fields(<[In]()> ByVal cmp As ENAMEFields) As Object
+	Default Property Item(<[In]()> ByVal cmp As ENAMEFields) As Object
 End Interface
 End Namespace

@@ -7,7 +7,7 @@ Public Interface IBBPhone
 	''' Takes a plain Integer rather than a field enum, so the compiler checks no field number.
 	''' </summary>
 	<DispId(1745027092)> _
-	Default Property Fields(<[In]()> ByVal cmp As Integer) As Object
+	Default Property Item(<[In]()> ByVal cmp As Integer) As Object
 End Interface
 
 <ComImport(), Guid("E5A4B1A1-D001-11D3-90B5-00C04F37AA48")> _

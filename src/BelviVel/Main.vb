@@ -539,7 +539,6 @@ Public Class Main
                             For Each objAddrHdr As PYDotNetAPI.IBBAddressHeader In objContact.AddressHeaders
                                 objBBPhones = objAddrHdr.Phones
                                 For Each objBBPhone In objAddrHdr.Phones
-                                    objBBPhone = objBBPhones.Item(1)
                                     s_Tmp = objBBPhone.Item(3)
                                     If s_Tmp = "Cellular" Or s_Tmp = "Home" Then
                                         s_EmergencyPhone = objBBPhone.Item(2)

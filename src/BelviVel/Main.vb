@@ -257,6 +257,7 @@ Public Class Main
             End If
         Catch ex As Exception
             MessageBox.Show("Could not create folder:" & objGalvaliaWorksFolder)
+            Me.Cursor = Cursors.Default
             Exit Sub
         End Try
 
@@ -267,6 +268,7 @@ Public Class Main
             End If
         Catch ex As Exception
             MessageBox.Show("Could not create folder:" & objMMWorksReportFolder)
+            Me.Cursor = Cursors.Default
             Exit Sub
         End Try
 
@@ -919,6 +921,7 @@ Public Class Main
         Dim FileLocation As String = Path.Combine(System.Windows.Forms.Application.StartupPath, reportFileName & ".rpt")
 
         If Not File.Exists(FileLocation) Then
+            Me.Cursor = Cursors.Default
             Throw New Exception("Unable to locate report file:" & vbCr & vbLf & FileLocation)
         End If
 

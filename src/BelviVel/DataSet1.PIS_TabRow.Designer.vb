@@ -5,8 +5,155 @@ Namespace BelviVel
 Partial Public Class DataSet1
     Inherits Global.System.Data.DataSet
     
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
     Partial Public Class PIS_TabRow
         Inherits Global.System.Data.DataRow
+        
+        Private tablePIS_Tab As PIS_TabDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablePIS_Tab = CType(Me.Table,PIS_TabDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property s_emp_id() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePIS_Tab.s_emp_idColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 's_emp_id' in table 'PIS_Tab' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePIS_Tab.s_emp_idColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property s_emp_ssn() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePIS_Tab.s_emp_ssnColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 's_emp_ssn' in table 'PIS_Tab' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePIS_Tab.s_emp_ssnColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property s_SUTA() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePIS_Tab.s_SUTAColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 's_SUTA' in table 'PIS_Tab' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePIS_Tab.s_SUTAColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property s_Tmp() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePIS_Tab.s_TmpColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 's_Tmp' in table 'PIS_Tab' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePIS_Tab.s_TmpColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property s_Position() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePIS_Tab.s_PositionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 's_Position' in table 'PIS_Tab' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePIS_Tab.s_PositionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property s_PositionID() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePIS_Tab.s_PositionIDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 's_PositionID' in table 'PIS_Tab' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePIS_Tab.s_PositionIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property s_DeptID() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePIS_Tab.s_DeptIDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 's_DeptID' in table 'PIS_Tab' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePIS_Tab.s_DeptIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property s_Function() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePIS_Tab.s_FunctionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 's_Function' in table 'PIS_Tab' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePIS_Tab.s_FunctionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property s_Ethnicity() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePIS_Tab.s_EthnicityColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 's_Ethnicity' in table 'PIS_Tab' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePIS_Tab.s_EthnicityColumn) = value
+            End Set
+        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -505,63 +652,21 @@ Partial Public Class DataSet1
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property s_DistAcct01() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tablePIS_Tab.s_DistAcct01Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 's_DistAcct01' in table 'PIS_Tab' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablePIS_Tab.s_DistAcct01Column) = value
-            End Set
-        End Property
+        Public Function Iss_emp_idNull() As Boolean
+            Return Me.IsNull(Me.tablePIS_Tab.s_emp_idColumn)
+        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property s_DistAcct02() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tablePIS_Tab.s_DistAcct02Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 's_DistAcct02' in table 'PIS_Tab' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablePIS_Tab.s_DistAcct02Column) = value
-            End Set
-        End Property
+        Public Sub Sets_emp_idNull()
+            Me(Me.tablePIS_Tab.s_emp_idColumn) = Global.System.Convert.DBNull
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property s_DistAcct03() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tablePIS_Tab.s_DistAcct03Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 's_DistAcct03' in table 'PIS_Tab' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablePIS_Tab.s_DistAcct03Column) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property s_DistAcct04() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tablePIS_Tab.s_DistAcct04Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 's_DistAcct04' in table 'PIS_Tab' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablePIS_Tab.s_DistAcct04Column) = value
-            End Set
-        End Property
+        Public Function Iss_emp_ssnNull() As Boolean
+            Return Me.IsNull(Me.tablePIS_Tab.s_emp_ssnColumn)
+        End Function
         
     End Class
     

@@ -13,6 +13,66 @@ Partial Public Class DataSet1
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property s_DistAcct01() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePIS_Tab.s_DistAcct01Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 's_DistAcct01' in table 'PIS_Tab' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePIS_Tab.s_DistAcct01Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property s_DistAcct02() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePIS_Tab.s_DistAcct02Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 's_DistAcct02' in table 'PIS_Tab' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePIS_Tab.s_DistAcct02Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property s_DistAcct03() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePIS_Tab.s_DistAcct03Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 's_DistAcct03' in table 'PIS_Tab' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePIS_Tab.s_DistAcct03Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property s_DistAcct04() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePIS_Tab.s_DistAcct04Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 's_DistAcct04' in table 'PIS_Tab' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePIS_Tab.s_DistAcct04Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property s_DistAcct05() As String
             Get
                 Try 
@@ -550,24 +610,6 @@ Partial Public Class DataSet1
                 Me(Me.tablePIS_Tab.m_DistAmt20Column) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function Iss_emp_idNull() As Boolean
-            Return Me.IsNull(Me.tablePIS_Tab.s_emp_idColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub Sets_emp_idNull()
-            Me(Me.tablePIS_Tab.s_emp_idColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function Iss_emp_ssnNull() As Boolean
-            Return Me.IsNull(Me.tablePIS_Tab.s_emp_ssnColumn)
-        End Function
         
     End Class
     

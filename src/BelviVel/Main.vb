@@ -127,11 +127,9 @@ Public Class Main
 
         Dim i As Integer
         Dim index As Integer
-        Dim dtDateOfEvent As Date
         Dim dtValidThroughDate As Date
         Dim dtMaxValidityStartDate As Date
-        Dim dtdtEventDate As Date
-        Dim dtValidLimitDate As Date
+        Dim dtValidityStartDate As Date
         Dim bInValidRange As Boolean
 
         '============================================================================
@@ -235,7 +233,6 @@ Public Class Main
         m_DistAmt19 = 0.0
         m_DistAmt20 = 0.0
 
-        Dim oCurrentTime As New ToolStripStatusLabel
         Dim dtCurrentTime As Date
 
         ' Captured once so every employee's pay records are judged against the same moment.
@@ -283,8 +280,6 @@ Public Class Main
             writer.WriteStartDocument()
 
             writer.WriteStartElement("PIS")
-
-            oCurrentTime.Text = "Program Opened."
 
             'load the valid positions in a hash table
             Dim cValidPYPositions As Collection
@@ -639,9 +634,9 @@ Public Class Main
                             ' month instead, 15.00 would stay.
                             bInValidRange = True
                             s_Tmp = objPay.Item(PYDotNetAPI.EPYEMPLOYEECOMPTYPESFields.PYEMPLOYEECOMPTYPES_fld_COMPTYPEBEGIN)
-                            dtValidLimitDate = objPay.Item(PYDotNetAPI.EPYEMPLOYEECOMPTYPESFields.PYEMPLOYEECOMPTYPES_fld_VALIDITYSTARTDATE)
-                            If dtValidLimitDate <> Nothing Then
-                                If dtValidLimitDate > dtCurrentTime Then
+                            dtValidityStartDate = objPay.Item(PYDotNetAPI.EPYEMPLOYEECOMPTYPESFields.PYEMPLOYEECOMPTYPES_fld_VALIDITYSTARTDATE)
+                            If dtValidityStartDate <> Nothing Then
+                                If dtValidityStartDate > dtCurrentTime Then
                                     bInValidRange = False
                                 End If
                             End If
@@ -652,7 +647,7 @@ Public Class Main
                                 End If
                             End If
                             ' end of pay is the pay amount
-                            If bInValidRange = True And dtValidLimitDate >= dtMaxValidityStartDate Then
+                            If bInValidRange = True And dtValidityStartDate >= dtMaxValidityStartDate Then
                                 m_PayRate = objPay.Item(PYDotNetAPI.EPYEMPLOYEECOMPTYPESFields.PYEMPLOYEECOMPTYPES_fld_AMOUNT)       ' This replaces with the latest valid pay rate from pay rate history.
                                 dtMaxValidityStartDate = objPay.Item(PYDotNetAPI.EPYEMPLOYEECOMPTYPESFields.PYEMPLOYEECOMPTYPES_fld_VALIDITYSTARTDATE)
                             End If
